@@ -61,7 +61,7 @@ Partial Public Class frmCGHZB
     ''' the box sends one query per keystroke. Any text other than the sentinel string goes to the
     ''' filtered query with that text as the category value, and this includes an empty box.
     ''' </summary>
-    Private Sub ToolStripComboBox4_TextChanged(sender As Object, e As System.EventArgs)
+    Private Sub ToolStripComboBox4_TextChanged(sender As Object, e As System.EventArgs) Handles ToolStripComboBox4.TextChanged
         If ToolStripComboBox4.Text = "显示全部" Then
             ' The full Value of each picker is passed, time of day included. DateTimePicker1
             ' always goes before DateTimePicker2 in every range call in this form, and the order
@@ -81,7 +81,7 @@ Partial Public Class frmCGHZB
     ''' This follows the same pattern as ToolStripComboBox4, here for CGDD5: the sentinel text
     ''' selects the unfiltered query, and any other text becomes the category value.
     ''' </summary>
-    Private Sub ToolStripComboBox6_TextChanged(sender As Object, e As System.EventArgs)
+    Private Sub ToolStripComboBox6_TextChanged(sender As Object, e As System.EventArgs) Handles ToolStripComboBox6.TextChanged
         If ToolStripComboBox6.Text = "显示全部" Then
             Me.CGDD5TableAdapter.FillBYSFKP(Me.DrabeDexDataSet9.CGDD5, DateTimePicker1.Value, DateTimePicker2.Value)
         Else
@@ -97,7 +97,7 @@ Partial Public Class frmCGHZB
     ''' <summary>
     ''' This follows the same pattern as ToolStripComboBox4, here for CGDD6.
     ''' </summary>
-    Private Sub ToolStripComboBox1_TextChanged(sender As Object, e As System.EventArgs)
+    Private Sub ToolStripComboBox1_TextChanged(sender As Object, e As System.EventArgs) Handles ToolStripComboBox1.TextChanged
         If ToolStripComboBox1.Text = "显示全部" Then
             Me.CGDD6TableAdapter.FillBYFPLX(Me.DrabeDexDataSet9.CGDD6, DateTimePicker1.Value, DateTimePicker2.Value)
         Else
@@ -112,7 +112,7 @@ Partial Public Class frmCGHZB
     ''' <summary>
     ''' This follows the same pattern as ToolStripComboBox4, here for CGDD7.
     ''' </summary>
-    Private Sub ToolStripComboBox2_TextChanged(sender As Object, e As System.EventArgs)
+    Private Sub ToolStripComboBox2_TextChanged(sender As Object, e As System.EventArgs) Handles ToolStripComboBox2.TextChanged
         If ToolStripComboBox2.Text = "显示全部" Then
             Me.CGDD7TableAdapter.FillBYSTATUS(Me.DrabeDexDataSet9.CGDD7, DateTimePicker1.Value, DateTimePicker2.Value)
         Else
@@ -127,7 +127,7 @@ Partial Public Class frmCGHZB
     ''' <summary>
     ''' This follows the same pattern as ToolStripComboBox4, here for CGDD8.
     ''' </summary>
-    Private Sub ToolStripComboBox3_TextChanged(sender As Object, e As System.EventArgs)
+    Private Sub ToolStripComboBox3_TextChanged(sender As Object, e As System.EventArgs) Handles ToolStripComboBox3.TextChanged
         If ToolStripComboBox3.Text = "显示全部" Then
             Me.CGDD8TableAdapter.FillBYJBR(Me.DrabeDexDataSet9.CGDD8, DateTimePicker1.Value, DateTimePicker2.Value)
         Else
@@ -143,7 +143,7 @@ Partial Public Class frmCGHZB
     ''' This follows the same pattern as ToolStripComboBox4, here for CGDD9, and it also runs a
     ''' query on every keystroke.
     ''' </summary>
-    Private Sub ToolStripLabel11_TextChanged(sender As Object, e As System.EventArgs)
+    Private Sub ToolStripLabel11_TextChanged(sender As Object, e As System.EventArgs) Handles ToolStripLabel11.TextChanged
         If ToolStripLabel11.Text = "显示全部" Then
             Me.CGDD9TableAdapter.FillBYBM(Me.DrabeDexDataSet9.CGDD9, DateTimePicker1.Value, DateTimePicker2.Value)
         Else
@@ -161,7 +161,7 @@ Partial Public Class frmCGHZB
     ''' PowderBlue. The style is set only for this formatting pass, and the cell's stored style is
     ''' left as it was.
     ''' </summary>
-    Private Sub CGDDDataGridView1_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub CGDDDataGridView1_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles CGDDDataGridView1.CellFormatting
         If e.RowIndex Mod 2 = 0 Then
             e.CellStyle.BackColor = Color.AntiqueWhite
         Else
@@ -178,7 +178,7 @@ Partial Public Class frmCGHZB
     ''' Every CellFormatting handler in this form uses the same two colours in the same even/odd
     ''' order. Changing the scheme means changing each of them, or the grids will no longer match.
     ''' </summary>
-    Private Sub CGDD1DataGridView_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub CGDD1DataGridView_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles CGDD1DataGridView.CellFormatting
         If e.RowIndex Mod 2 = 0 Then
             e.CellStyle.BackColor = Color.AntiqueWhite
         Else
@@ -191,7 +191,7 @@ Partial Public Class frmCGHZB
 
     End Sub
 
-    Private Sub CGDD2DataGridView_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub CGDD2DataGridView_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles CGDD2DataGridView.CellFormatting
         If e.RowIndex Mod 2 = 0 Then
             e.CellStyle.BackColor = Color.AntiqueWhite
         Else
@@ -204,7 +204,7 @@ Partial Public Class frmCGHZB
 
     End Sub
 
-    Private Sub CGDD3DataGridView_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub CGDD3DataGridView_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles CGDD3DataGridView.CellFormatting
         If e.RowIndex Mod 2 = 0 Then
             e.CellStyle.BackColor = Color.AntiqueWhite
         Else
@@ -217,7 +217,7 @@ Partial Public Class frmCGHZB
 
     End Sub
 
-    Private Sub CGDD4DataGridView_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub CGDD4DataGridView_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles CGDD4DataGridView.CellFormatting
         If e.RowIndex Mod 2 = 0 Then
             e.CellStyle.BackColor = Color.AntiqueWhite
         Else
@@ -230,7 +230,7 @@ Partial Public Class frmCGHZB
 
     End Sub
 
-    Private Sub CGDD5DataGridView_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub CGDD5DataGridView_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles CGDD5DataGridView.CellFormatting
         If e.RowIndex Mod 2 = 0 Then
             e.CellStyle.BackColor = Color.AntiqueWhite
         Else
@@ -243,7 +243,7 @@ Partial Public Class frmCGHZB
 
     End Sub
 
-    Private Sub CGDD6DataGridView_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub CGDD6DataGridView_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles CGDD6DataGridView.CellFormatting
         If e.RowIndex Mod 2 = 0 Then
             e.CellStyle.BackColor = Color.AntiqueWhite
         Else
@@ -256,7 +256,7 @@ Partial Public Class frmCGHZB
 
     End Sub
 
-    Private Sub CGDD7DataGridView_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub CGDD7DataGridView_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles CGDD7DataGridView.CellFormatting
         If e.RowIndex Mod 2 = 0 Then
             e.CellStyle.BackColor = Color.AntiqueWhite
         Else
@@ -269,7 +269,7 @@ Partial Public Class frmCGHZB
 
     End Sub
 
-    Private Sub CGDD8DataGridView_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub CGDD8DataGridView_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles CGDD8DataGridView.CellFormatting
         If e.RowIndex Mod 2 = 0 Then
             e.CellStyle.BackColor = Color.AntiqueWhite
         Else
@@ -283,7 +283,7 @@ Partial Public Class frmCGHZB
 
     End Sub
 
-    Private Sub CGDD9DataGridView_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub CGDD9DataGridView_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles CGDD9DataGridView.CellFormatting
         If e.RowIndex Mod 2 = 0 Then
             e.CellStyle.BackColor = Color.AntiqueWhite
         Else
@@ -298,7 +298,7 @@ Partial Public Class frmCGHZB
     ''' refilled with its plain Fill query, which takes no dates and never reads any combo text, so
     ''' a category chosen in a combo is not reapplied after a date change.
     ''' </summary>
-    Private Sub DateTimePicker1_ValueChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub DateTimePicker1_ValueChanged(sender As System.Object, e As System.EventArgs) Handles DateTimePicker1.ValueChanged
         Me.CGDD9TableAdapter.Fill(Me.DrabeDexDataSet9.CGDD9)
         Me.CGDD8TableAdapter.Fill(Me.DrabeDexDataSet9.CGDD8)
         Me.CGDD7TableAdapter.Fill(Me.DrabeDexDataSet9.CGDD7)
@@ -326,7 +326,7 @@ Partial Public Class frmCGHZB
     ''' date was moved. Setting both pickers in code raises ValueChanged once per picker, so all
     ''' eleven fills run twice.
     ''' </summary>
-    Private Sub DateTimePicker2_ValueChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub DateTimePicker2_ValueChanged(sender As System.Object, e As System.EventArgs) Handles DateTimePicker2.ValueChanged
         Me.CGDD9TableAdapter.Fill(Me.DrabeDexDataSet9.CGDD9)
         Me.CGDD8TableAdapter.Fill(Me.DrabeDexDataSet9.CGDD8)
         Me.CGDD7TableAdapter.Fill(Me.DrabeDexDataSet9.CGDD7)
@@ -632,7 +632,7 @@ Partial Public Class frmCGHZB
 
     End Sub
 
-    Private Sub CGDDDataGridView2_CellFormatting(sender As System.Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub CGDDDataGridView2_CellFormatting(sender As System.Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles CGDDDataGridView2.CellFormatting
         If e.RowIndex Mod 2 = 0 Then
             e.CellStyle.BackColor = Color.AntiqueWhite
         Else
@@ -647,7 +647,7 @@ Partial Public Class frmCGHZB
     ''' open with its connections closed. A later TableAdapter Fill reopens a closed connection only
     ''' for the length of that call.
     ''' </summary>
-    Private Sub frmCGHZB_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub frmCGHZB_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Me.CGDD9TableAdapter.Connection.Close()
         Me.CGDD8TableAdapter.Connection.Close()
         Me.CGDD7TableAdapter.Connection.Close()
