@@ -342,6 +342,40 @@ Partial Public Class frmCGHZB
         GYSTB()
     End Sub
 
+    ''' <summary>
+    ''' 采购图表: one bar a day, the purchase amount (sum of JE) of the orders in
+    ''' DrabeDexDataSet3.CGDD dated that day, days in order.
+    ''' </summary>
+    Private Sub CGTB()
+        Dim sums = From row In Me.DrabeDexDataSet3.CGDD.AsEnumerable()
+                   Group By RQ = row.Field(Of Date)("RQ").Date Into JE = Sum(row.Field(Of Decimal?)("JE"))
+                   Order By RQ
+        DrawBars(ZedGraphControl1, "采购图表", sums.Select(Function(day) day.RQ.ToString("yyyy-MM-dd")), sums.Select(Function(day) day.JE))
+    End Sub
+
+    ''' <summary>
+    ''' 供应商图表: one bar a supplier (GYS), the purchase amount (sum of JE) of its orders in
+    ''' DrabeDexDataSet3.CGDD.
+    ''' </summary>
+    Private Sub GYSTB()
+        Dim sums = From row In Me.DrabeDexDataSet3.CGDD.AsEnumerable()
+                   Group By GYS = row("GYS").ToString() Into JE = Sum(row.Field(Of Decimal?)("JE"))
+        DrawBars(ZedGraphControl2, "供应商图表", sums.Select(Function(supplier) supplier.GYS), sums.Select(Function(supplier) supplier.JE))
+    End Sub
+
+    ''' <summary>
+    ''' Replaces what the chart showed with one bar a label.
+    ''' </summary>
+    Private Sub DrawBars(chart As ZedGraphControl, title As String, labels As IEnumerable(Of String), sums As IEnumerable(Of Decimal?))
+        chart.GraphPane.Title.Text = title
+        chart.GraphPane.CurveList.Clear()
+        chart.GraphPane.XAxis.Type = AxisType.Text
+        chart.GraphPane.XAxis.Scale.TextLabels = labels.ToArray()
+        chart.GraphPane.AddBar("JE", Nothing, sums.Select(Function(je) CDbl(je.GetValueOrDefault())).ToArray(), Color.SteelBlue)
+        chart.AxisChange()
+        chart.Invalidate()
+    End Sub
+
     Private Sub ToolStripButton1_Click(sender As System.Object, e As System.EventArgs)
         If TabControl1.SelectedTab Is TabPage1 Then
 
