@@ -21,7 +21,7 @@ as_postgres() { su postgres -c "psql -tAc \"$1\""; }
     as_postgres "CREATE ROLE drabedex LOGIN PASSWORD 'drabedex'"
 [ "$(as_postgres "SELECT 1 FROM pg_database WHERE datname = 'drabedex'")" = 1 ] ||
     as_postgres "CREATE DATABASE drabedex OWNER drabedex"
-PGPASSWORD=drabedex psql -h localhost -U drabedex -d drabedex -q -f src/schema.sql
+PGPASSWORD=drabedex PGOPTIONS=--client-min-messages=warning psql -h localhost -U drabedex -d drabedex -q -f src/schema.sql
 
 display() { if [ -n "${DISPLAY:-}" ]; then "$@"; else xvfb-run -a "$@"; fi; }
 case "${1:-}" in
