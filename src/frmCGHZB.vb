@@ -50,8 +50,7 @@ Partial Public Class frmCGHZB
     Friend WithEvents CGDD8TableAdapter As drabeDex.drabeDexDataSet9TableAdapters.CGDD8TableAdapter
     Friend WithEvents CGDD9TableAdapter As drabeDex.drabeDexDataSet9TableAdapters.CGDD9TableAdapter
     ''' <summary>
-    ''' This is a separate dataset with its own CGDD table. It is the only table here that is filled
-    ''' by date range when a picker changes.
+    ''' This is a separate dataset with its own CGDD table. A picker change fills it by date range.
     ''' </summary>
     Friend WithEvents DrabeDexDataSet3 As drabeDex.drabeDexDataSet3
     Friend WithEvents CGDDTableAdapter1 As drabeDex.drabeDexDataSet3TableAdapters.CGDDTableAdapter
@@ -294,18 +293,18 @@ Partial Public Class frmCGHZB
 
 
     ''' <summary>
-    ''' Only the DrabeDexDataSet3 fill below is given the picker range. Every other table is
-    ''' refilled with its plain Fill query, which takes no dates and never reads any combo text, so
-    ''' a category chosen in a combo is not reapplied after a date change.
+    ''' The tables that a combo filters are refilled through that combo's handler, with the picker
+    ''' range and the combo's text. CGDD, CGDD1, CGDD2 and CGDD4 are refilled with their plain Fill
+    ''' query, which takes no dates, and DrabeDexDataSet3.CGDD with the picker range.
     ''' </summary>
     Private Sub DateTimePicker1_ValueChanged(sender As System.Object, e As System.EventArgs) Handles DateTimePicker1.ValueChanged
-        Me.CGDD9TableAdapter.Fill(Me.DrabeDexDataSet9.CGDD9)
-        Me.CGDD8TableAdapter.Fill(Me.DrabeDexDataSet9.CGDD8)
-        Me.CGDD7TableAdapter.Fill(Me.DrabeDexDataSet9.CGDD7)
-        Me.CGDD6TableAdapter.Fill(Me.DrabeDexDataSet9.CGDD6)
-        Me.CGDD5TableAdapter.Fill(Me.DrabeDexDataSet9.CGDD5)
+        ToolStripLabel11_TextChanged(sender, e)
+        ToolStripComboBox3_TextChanged(sender, e)
+        ToolStripComboBox2_TextChanged(sender, e)
+        ToolStripComboBox1_TextChanged(sender, e)
+        ToolStripComboBox6_TextChanged(sender, e)
         Me.CGDD4TableAdapter.Fill(Me.DrabeDexDataSet9.CGDD4)
-        Me.CGDD3TableAdapter.Fill(Me.DrabeDexDataSet9.CGDD3)
+        ToolStripComboBox4_TextChanged(sender, e)
         Me.CGDD2TableAdapter.Fill(Me.DrabeDexDataSet9.CGDD2)
         ' DrabeDexDataSet3.CGDD is a different table from the DrabeDexDataSet9.CGDD filled on the
         ' next line. Of the two, only this copy is limited to the range between the pickers.
@@ -327,13 +326,13 @@ Partial Public Class frmCGHZB
     ''' eleven fills run twice.
     ''' </summary>
     Private Sub DateTimePicker2_ValueChanged(sender As System.Object, e As System.EventArgs) Handles DateTimePicker2.ValueChanged
-        Me.CGDD9TableAdapter.Fill(Me.DrabeDexDataSet9.CGDD9)
-        Me.CGDD8TableAdapter.Fill(Me.DrabeDexDataSet9.CGDD8)
-        Me.CGDD7TableAdapter.Fill(Me.DrabeDexDataSet9.CGDD7)
-        Me.CGDD6TableAdapter.Fill(Me.DrabeDexDataSet9.CGDD6)
-        Me.CGDD5TableAdapter.Fill(Me.DrabeDexDataSet9.CGDD5)
+        ToolStripLabel11_TextChanged(sender, e)
+        ToolStripComboBox3_TextChanged(sender, e)
+        ToolStripComboBox2_TextChanged(sender, e)
+        ToolStripComboBox1_TextChanged(sender, e)
+        ToolStripComboBox6_TextChanged(sender, e)
         Me.CGDD4TableAdapter.Fill(Me.DrabeDexDataSet9.CGDD4)
-        Me.CGDD3TableAdapter.Fill(Me.DrabeDexDataSet9.CGDD3)
+        ToolStripComboBox4_TextChanged(sender, e)
         Me.CGDD2TableAdapter.Fill(Me.DrabeDexDataSet9.CGDD2)
         Me.CGDDTableAdapter1.FillBySJJY(Me.DrabeDexDataSet3.CGDD, DateTimePicker1.Value, DateTimePicker2.Value)
         Me.CGDDTableAdapter.Fill(Me.DrabeDexDataSet9.CGDD)

@@ -68,8 +68,8 @@ Public Class frmCGHZBTests
     Public Sub EitherPickerFillsEveryTableAndTheRangeTableWithTheRangeOrders()
         SetRange(#12/1/2026#, #12/31/2026#)
         Assert.Equal(10, form.DrabeDexDataSet9.Tables.Count)
-        For Each table As DataTable In form.DrabeDexDataSet9.Tables
-            Assert.Equal({"D1", "D2", "D3", "D4"}, OrderNumbers(table))
+        For Each table In {"CGDD", "CGDD1", "CGDD2", "CGDD4"}
+            Assert.Equal({"D1", "D2", "D3", "D4"}, OrderNumbers(form.DrabeDexDataSet9.Tables(table)))
         Next
         Assert.Equal({"D1", "D2", "D3"}, OrderNumbers(form.DrabeDexDataSet3.CGDD))
         form.DateTimePicker1.Value = #12/1/2026 12:00:00 PM#
@@ -101,6 +101,10 @@ Public Class frmCGHZBTests
         Assert.Equal({"D1", "D2", "D3"}, OrderNumbers(form.DrabeDexDataSet9.Tables(table)))
         form.ToolStrip1.Items(combo).Text = "A"
         Assert.Equal({"D1", "D3"}, OrderNumbers(form.DrabeDexDataSet9.Tables(table)))
+        form.DateTimePicker2.Value = #12/2/2026#
+        Assert.Equal({"D1"}, OrderNumbers(form.DrabeDexDataSet9.Tables(table)))
+        form.DateTimePicker1.Value = #11/1/2026#
+        Assert.Equal({"D1", "D4"}, OrderNumbers(form.DrabeDexDataSet9.Tables(table)))
         form.ToolStrip1.Items(combo).Text = ""
         Assert.Empty(form.DrabeDexDataSet9.Tables(table).Rows)
     End Sub
@@ -108,6 +112,9 @@ Public Class frmCGHZBTests
     <Fact>
     Public Sub EveryGridPaintsEvenRowsAntiqueWhiteAndOddRowsPowderBlue()
         form.Show()
+        For Each combo In {"ToolStripComboBox4", "ToolStripComboBox6", "ToolStripComboBox1", "ToolStripComboBox2", "ToolStripComboBox3", "ToolStripLabel11"}
+            form.ToolStrip1.Items(combo).Text = "显示全部"
+        Next
         SetRange(#12/1/2026#, #12/31/2026#)
         Dim grids = {form.CGDDDataGridView1, form.CGDD1DataGridView, form.CGDD2DataGridView, form.CGDD3DataGridView,
                      form.CGDD4DataGridView, form.CGDD5DataGridView, form.CGDD6DataGridView, form.CGDD7DataGridView,
