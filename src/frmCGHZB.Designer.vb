@@ -34,7 +34,7 @@ Partial Class frmCGHZB
         Me.ToolStripLabel5 = New System.Windows.Forms.ToolStripLabel()
         Me.ToolStripComboBox3 = New System.Windows.Forms.ToolStripComboBox()
         Me.ToolStripLabel6 = New System.Windows.Forms.ToolStripLabel()
-        Me.ToolStripLabel11 = New System.Windows.Forms.ToolStripComboBox()
+        Me.ToolStripComboBox5 = New System.Windows.Forms.ToolStripComboBox()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.DateTimePicker1 = New System.Windows.Forms.DateTimePicker()
@@ -86,7 +86,7 @@ Partial Class frmCGHZB
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel1, Me.ToolStripComboBox4, Me.ToolStripLabel2, Me.ToolStripComboBox6, Me.ToolStripLabel3, Me.ToolStripComboBox1, Me.ToolStripLabel4, Me.ToolStripComboBox2, Me.ToolStripLabel5, Me.ToolStripComboBox3, Me.ToolStripLabel6, Me.ToolStripLabel11})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel1, Me.ToolStripComboBox4, Me.ToolStripLabel2, Me.ToolStripComboBox6, Me.ToolStripLabel3, Me.ToolStripComboBox1, Me.ToolStripLabel4, Me.ToolStripComboBox2, Me.ToolStripLabel5, Me.ToolStripComboBox3, Me.ToolStripLabel6, Me.ToolStripComboBox5})
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.TabIndex = 0
         '
@@ -150,11 +150,11 @@ Partial Class frmCGHZB
         Me.ToolStripLabel6.Name = "ToolStripLabel6"
         Me.ToolStripLabel6.Text = "部门"
         '
-        'ToolStripLabel11
+        'ToolStripComboBox5
         '
-        Me.ToolStripLabel11.Items.AddRange(New Object() {"显示全部"})
-        Me.ToolStripLabel11.Name = "ToolStripLabel11"
-        Me.ToolStripLabel11.Size = New System.Drawing.Size(90, 25)
+        Me.ToolStripComboBox5.Items.AddRange(New Object() {"显示全部"})
+        Me.ToolStripComboBox5.Name = "ToolStripComboBox5"
+        Me.ToolStripComboBox5.Size = New System.Drawing.Size(90, 25)
         '
         'Panel1
         '

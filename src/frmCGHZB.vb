@@ -11,7 +11,7 @@ Partial Public Class frmCGHZB
     Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
     ''' <summary>
     ''' Each combo filters exactly one table: ToolStripComboBox4 filters CGDD3, 6 filters CGDD5, 1
-    ''' filters CGDD6, 2 filters CGDD7, 3 filters CGDD8, and ToolStripLabel11 filters CGDD9. CGDD,
+    ''' filters CGDD6, 2 filters CGDD7, 3 filters CGDD8, and 5 filters CGDD9. CGDD,
     ''' CGDD1, CGDD2 and CGDD4 have no combo filter.
     ''' </summary>
     Friend WithEvents ToolStripComboBox4 As System.Windows.Forms.ToolStripComboBox
@@ -19,11 +19,7 @@ Partial Public Class frmCGHZB
     Friend WithEvents ToolStripComboBox1 As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents ToolStripComboBox2 As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents ToolStripComboBox3 As System.Windows.Forms.ToolStripComboBox
-    ''' <summary>
-    ''' Despite its name, this control is a combo box, and it follows the same sentinel rule as the
-    ''' other combos.
-    ''' </summary>
-    Friend WithEvents ToolStripLabel11 As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripComboBox5 As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
@@ -134,7 +130,7 @@ Partial Public Class frmCGHZB
         End If
     End Sub
 
-    Private Sub ToolStripLabel11_Click(sender As Object, e As System.EventArgs)
+    Private Sub ToolStripComboBox5_Click(sender As Object, e As System.EventArgs)
 
     End Sub
 
@@ -142,11 +138,11 @@ Partial Public Class frmCGHZB
     ''' This follows the same pattern as ToolStripComboBox4, here for CGDD9, and it also runs a
     ''' query on every keystroke.
     ''' </summary>
-    Private Sub ToolStripLabel11_TextChanged(sender As Object, e As System.EventArgs) Handles ToolStripLabel11.TextChanged
-        If ToolStripLabel11.Text = "显示全部" Then
+    Private Sub ToolStripComboBox5_TextChanged(sender As Object, e As System.EventArgs) Handles ToolStripComboBox5.TextChanged
+        If ToolStripComboBox5.Text = "显示全部" Then
             Me.CGDD9TableAdapter.FillBYBM(Me.DrabeDexDataSet9.CGDD9, DateTimePicker1.Value, DateTimePicker2.Value)
         Else
-            Me.CGDD9TableAdapter.FillByBMFL(Me.DrabeDexDataSet9.CGDD9, DateTimePicker1.Value, DateTimePicker2.Value, ToolStripLabel11.Text)
+            Me.CGDD9TableAdapter.FillByBMFL(Me.DrabeDexDataSet9.CGDD9, DateTimePicker1.Value, DateTimePicker2.Value, ToolStripComboBox5.Text)
         End If
     End Sub
 
@@ -298,7 +294,7 @@ Partial Public Class frmCGHZB
     ''' query, which takes no dates, and DrabeDexDataSet3.CGDD with the picker range.
     ''' </summary>
     Private Sub DateTimePicker1_ValueChanged(sender As System.Object, e As System.EventArgs) Handles DateTimePicker1.ValueChanged
-        ToolStripLabel11_TextChanged(sender, e)
+        ToolStripComboBox5_TextChanged(sender, e)
         ToolStripComboBox3_TextChanged(sender, e)
         ToolStripComboBox2_TextChanged(sender, e)
         ToolStripComboBox1_TextChanged(sender, e)
@@ -326,7 +322,7 @@ Partial Public Class frmCGHZB
     ''' eleven fills run twice.
     ''' </summary>
     Private Sub DateTimePicker2_ValueChanged(sender As System.Object, e As System.EventArgs) Handles DateTimePicker2.ValueChanged
-        ToolStripLabel11_TextChanged(sender, e)
+        ToolStripComboBox5_TextChanged(sender, e)
         ToolStripComboBox3_TextChanged(sender, e)
         ToolStripComboBox2_TextChanged(sender, e)
         ToolStripComboBox1_TextChanged(sender, e)

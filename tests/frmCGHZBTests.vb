@@ -94,7 +94,7 @@ Public Class frmCGHZBTests
     <InlineData("ToolStripComboBox1", "CGDD6")>
     <InlineData("ToolStripComboBox2", "CGDD7")>
     <InlineData("ToolStripComboBox3", "CGDD8")>
-    <InlineData("ToolStripLabel11", "CGDD9")>
+    <InlineData("ToolStripComboBox5", "CGDD9")>
     Public Sub ComboRefillsItsTableWithTheRangeOrdersOfItsCategory(combo As String, table As String)
         SetRange(#12/1/2026#, #12/31/2026#)
         form.ToolStrip1.Items(combo).Text = "显示全部"
@@ -112,7 +112,7 @@ Public Class frmCGHZBTests
     <Fact>
     Public Sub EveryGridPaintsEvenRowsAntiqueWhiteAndOddRowsPowderBlue()
         form.Show()
-        For Each combo In {"ToolStripComboBox4", "ToolStripComboBox6", "ToolStripComboBox1", "ToolStripComboBox2", "ToolStripComboBox3", "ToolStripLabel11"}
+        For Each combo In {"ToolStripComboBox4", "ToolStripComboBox6", "ToolStripComboBox1", "ToolStripComboBox2", "ToolStripComboBox3", "ToolStripComboBox5"}
             form.ToolStrip1.Items(combo).Text = "显示全部"
         Next
         SetRange(#12/1/2026#, #12/31/2026#)
