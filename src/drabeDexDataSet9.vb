@@ -104,7 +104,7 @@ Namespace drabeDexDataSet9TableAdapters
     Public Class CGDD5TableAdapter
         Inherits CGDDTableAdapterBase
 
-        Public Function FillBySFKP(table As DataTable, fromDate As Date, toDate As Date) As Integer
+        Public Function FillBYSFKP(table As DataTable, fromDate As Date, toDate As Date) As Integer
             Return FillByRange(table, fromDate, toDate)
         End Function
 
@@ -116,7 +116,7 @@ Namespace drabeDexDataSet9TableAdapters
     Public Class CGDD6TableAdapter
         Inherits CGDDTableAdapterBase
 
-        Public Function FillByFPLX(table As DataTable, fromDate As Date, toDate As Date) As Integer
+        Public Function FillBYFPLX(table As DataTable, fromDate As Date, toDate As Date) As Integer
             Return FillByRange(table, fromDate, toDate)
         End Function
 
@@ -128,7 +128,7 @@ Namespace drabeDexDataSet9TableAdapters
     Public Class CGDD7TableAdapter
         Inherits CGDDTableAdapterBase
 
-        Public Function FillBySTATUS(table As DataTable, fromDate As Date, toDate As Date) As Integer
+        Public Function FillBYSTATUS(table As DataTable, fromDate As Date, toDate As Date) As Integer
             Return FillByRange(table, fromDate, toDate)
         End Function
 
@@ -140,7 +140,7 @@ Namespace drabeDexDataSet9TableAdapters
     Public Class CGDD8TableAdapter
         Inherits CGDDTableAdapterBase
 
-        Public Function FillByJBR(table As DataTable, fromDate As Date, toDate As Date) As Integer
+        Public Function FillBYJBR(table As DataTable, fromDate As Date, toDate As Date) As Integer
             Return FillByRange(table, fromDate, toDate)
         End Function
 
@@ -152,7 +152,7 @@ Namespace drabeDexDataSet9TableAdapters
     Public Class CGDD9TableAdapter
         Inherits CGDDTableAdapterBase
 
-        Public Function FillByBM(table As DataTable, fromDate As Date, toDate As Date) As Integer
+        Public Function FillBYBM(table As DataTable, fromDate As Date, toDate As Date) As Integer
             Return FillByRange(table, fromDate, toDate)
         End Function
 
